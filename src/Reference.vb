@@ -14,6 +14,20 @@ Namespace InformUp.WorkItem
     '''<remarks/>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.34209")>  _
     Public Delegate Sub UploadFileCompletedEventHandler(ByVal sender As Object, ByVal e As UploadFileCompletedEventArgs)
+    
+    Public Class AddWorkItemCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        Public Sub New(ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+        End Sub
+    End Class
+    
+    Public Class UploadFileCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        Public Sub New(ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+        End Sub
+    End Class
 End Namespace
 
 
